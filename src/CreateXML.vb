@@ -124,7 +124,7 @@ Module CreateXML
         ' and the trimmed store code is "3". Codes not listed here leave both empty. KPN sets only
         ' odemeSekli, so odemeAraci stays empty.
         If odm.Rows.Count = 1 And RTrim(fb("sMagaza")) = "3" Then
-            Select Case RTrim(odm(0)("sOdemeSekli"))
+            Select Case RTrim(odm.Rows(0)("sOdemeSekli"))
                 Case "HVL"
                     odemeSekli = "EFT/HAVALE" : odemeAraci = "EFT/HAVALE"
                 Case "KKÖ"
@@ -132,15 +132,15 @@ Module CreateXML
                 Case "KNÖ"
                     odemeSekli = "KAPIDAODEME" : odemeAraci = mainform.txtCargo.Text
                 Case "PST"
-                    odemeSekli = "ODEMEARACISI" : odemeAraci = odm(0)("sAciklama")
+                    odemeSekli = "ODEMEARACISI" : odemeAraci = odm.Rows(0)("sAciklama")
                 Case "KPN"
-                    odemeSekli = "DIGER - " & odm(0)("sAciklama")
+                    odemeSekli = "DIGER - " & odm.Rows(0)("sAciklama")
             End Select
         End If
         ' This runs after the mapping above, whatever the store or payment count. If the first
         ' payment row has nOdemeKodu 5, it replaces odemeSekli while keeping any odemeAraci
-        ' already set. Because odm(0) is read unconditionally, odm needs at least one row.
-        If odm(0)("nOdemeKodu") = 5 Then odemeSekli = "KREDIKARTI/BANKAKARTI"
+        ' already set. Because odm.Rows(0) is read unconditionally, odm needs at least one row.
+        If odm.Rows(0)("nOdemeKodu") = 5 Then odemeSekli = "KREDIKARTI/BANKAKARTI"
         ' The trimmed values are written back into the caller's row. Later checks such as
         ' fb("sMagaza") = "3" compare without RTrim and rely on this.
         fb("sMagaza") = RTrim(fb("sMagaza")) : fb("sVergiNo") = RTrim(fb("sVergiNo"))

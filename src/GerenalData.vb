@@ -7,17 +7,18 @@ Module GerenalData
     End Function
 
 
-    Function GDRow(sqlCumle As String, connection As SqlClient.SqlConnection) As DataRow
-        Dim DT As DataTable = GDTable(sqlCumle, connection)
+    Function GDRow(sqlCumle As String, connection As SqlClient.SqlConnection, ParamArray parametreler() As SqlClient.SqlParameter) As DataRow
+        Dim DT As DataTable = GDTable(sqlCumle, connection, parametreler)
         ' Also Nothing when the query failed, because GDTable then returns an empty table.
         If DT.Rows.Count = 0 Then Return Nothing
         Return DT.Rows(0)
     End Function
-    Function GetSqlBuild(connectionString As String, queryString As String) As Boolean      'sadece sql komutu çalıştırılması için
+    Function GetSqlBuild(connectionString As String, queryString As String, ParamArray parametreler() As SqlClient.SqlParameter) As Boolean      'sadece sql komutu çalıştırılması için
         Using connection As New SqlClient.SqlConnection(connectionString)
             ' Set dateformat dmy makes date literals read as day-month-year. On error the message
             ' goes to the console and False is returned.
             Dim comm As New SqlClient.SqlCommand("set dateformat dmy " & queryString, connection)
+            comm.Parameters.AddRange(parametreler)
             Try
                 If connection.State = ConnectionState.Closed Then connection.Open()
                 ' True only when at least one row was affected.
@@ -27,8 +28,9 @@ Module GerenalData
             End Try
         End Using
     End Function
-    Function GDTable(sqlCumle As String, connection As SqlClient.SqlConnection) As DataTable
+    Function GDTable(sqlCumle As String, connection As SqlClient.SqlConnection, ParamArray parametreler() As SqlClient.SqlParameter) As DataTable
         Dim SqlAdapter As New SqlClient.SqlDataAdapter("set dateformat dmy " & sqlCumle, connection)
+        SqlAdapter.SelectCommand.Parameters.AddRange(parametreler)
         Dim DT As New DataTable
         Try
             ' The connection must be closed on entry. It is closed again afterwards, but the

@@ -759,4 +759,20 @@ Namespace tr.com.efinans.connector
         End Property
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://service.connector.uut.cs.com.tr/")>  _
+    Public Enum kontorBirimi
+        
+        ADET
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://service.connector.uut.cs.com.tr/")>  _
+    Public Enum kontorTipi
+        
+        FATURA
+    End Enum
+    
 End Namespace

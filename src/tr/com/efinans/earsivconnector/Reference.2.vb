@@ -527,4 +527,12 @@ Namespace tr.com.efinans.earsivconnector
             End Set
         End Property
     End Class
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://service.earsiv.uut.cs.com.tr/")>  _
+    Public Enum belgeFormatiEnum
+        
+        UBL
+    End Enum
+    
 End Namespace

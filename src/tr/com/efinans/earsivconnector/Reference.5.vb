@@ -1084,4 +1084,148 @@ Namespace tr.com.efinans.earsivconnector
         End Property
     End Class
     
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub aliciEpostaEkleSilGuncelleCompletedEventHandler(ByVal sender As Object, ByVal e As aliciEpostaEkleSilGuncelleCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub eFaturaKayitliKullaniciListeleCompletedEventHandler(ByVal sender As Object, ByVal e As eFaturaKayitliKullaniciListeleCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub efaturaKullanicisiCompletedEventHandler(ByVal sender As Object, ByVal e As efaturaKullanicisiCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub efaturaKullanicisiKontrolCompletedEventHandler(ByVal sender As Object, ByVal e As efaturaKullanicisiKontrolCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub ePostaDurumSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As ePostaDurumSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub ePostaGonderCompletedEventHandler(ByVal sender As Object, ByVal e As ePostaGonderCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaIptalEtCompletedEventHandler(ByVal sender As Object, ByVal e As faturaIptalEtCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaIptaliKaldirCompletedEventHandler(ByVal sender As Object, ByVal e As faturaIptaliKaldirCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaItirazEtCompletedEventHandler(ByVal sender As Object, ByVal e As faturaItirazEtCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaItirazKaldirCompletedEventHandler(ByVal sender As Object, ByVal e As faturaItirazKaldirCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaListeSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As faturaListeSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaListeSorgulaCountCompletedEventHandler(ByVal sender As Object, ByVal e As faturaListeSorgulaCountCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaListeSorgulaPortalCompletedEventHandler(ByVal sender As Object, ByVal e As faturaListeSorgulaPortalCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaNoUretCompletedEventHandler(ByVal sender As Object, ByVal e As faturaNoUretCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaOlusturCompletedEventHandler(ByVal sender As Object, ByVal e As faturaOlusturCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaOlusturExtCompletedEventHandler(ByVal sender As Object, ByVal e As faturaOlusturExtCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaOnizlemeCompletedEventHandler(ByVal sender As Object, ByVal e As faturaOnizlemeCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As faturaSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaSorgulaExtCompletedEventHandler(ByVal sender As Object, ByVal e As faturaSorgulaExtCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaTaslakOlusturCompletedEventHandler(ByVal sender As Object, ByVal e As faturaTaslakOlusturCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaTaslakOnizlemeCompletedEventHandler(ByVal sender As Object, ByVal e As faturaTaslakOnizlemeCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaTaslakSilCompletedEventHandler(ByVal sender As Object, ByVal e As faturaTaslakSilCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaTaslakSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As faturaTaslakSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaTaslaktanOlusturCompletedEventHandler(ByVal sender As Object, ByVal e As faturaTaslaktanOlusturCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub faturaZipiAlCompletedEventHandler(ByVal sender As Object, ByVal e As faturaZipiAlCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub kontorBilgisiGetirCompletedEventHandler(ByVal sender As Object, ByVal e As kontorBilgisiGetirCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub okcRaporBolumAlCompletedEventHandler(ByVal sender As Object, ByVal e As okcRaporBolumAlCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub okcRaporKaydetCompletedEventHandler(ByVal sender As Object, ByVal e As okcRaporKaydetCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub okcRaporOlusturGonderCompletedEventHandler(ByVal sender As Object, ByVal e As okcRaporOlusturGonderCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumAlCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumAlCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumBilgisiAlCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumBilgisiAlCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumleriOlusturCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumleriOlusturCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumListesiDetayliSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumListesiDetayliSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumListesiSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumListesiSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumListesiSorgulaWithInputCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumListesiSorgulaWithInputCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumRaporNoGuncelleImzalaCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumRaporNoGuncelleImzalaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporBolumSilCompletedEventHandler(ByVal sender As Object, ByVal e As raporBolumSilCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub rapordaFaturaSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As rapordaFaturaSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporDurumSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As raporDurumSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub raporGonderCompletedEventHandler(ByVal sender As Object, ByVal e As raporGonderCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub servisSaglayicidanEpostaDurumSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As servisSaglayicidanEpostaDurumSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub smsDurumSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As smsDurumSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub smsGonderCompletedEventHandler(ByVal sender As Object, ByVal e As smsGonderCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub topluFaturaPaketDosyaGonderCompletedEventHandler(ByVal sender As Object, ByVal e As topluFaturaPaketDosyaGonderCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub topluFaturaPaketDosyasiSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As topluFaturaPaketDosyasiSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub topluFaturaPaketOnaylaCompletedEventHandler(ByVal sender As Object, ByVal e As topluFaturaPaketOnaylaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub topluFaturaPaketSorgulaCompletedEventHandler(ByVal sender As Object, ByVal e As topluFaturaPaketSorgulaCompletedEventArgs)
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.4084.0")>  _
+    Public Delegate Sub yapilandirmaAyarlariAlCompletedEventHandler(ByVal sender As Object, ByVal e As yapilandirmaAyarlariAlCompletedEventArgs)
+    
 End Namespace
