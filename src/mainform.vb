@@ -16,7 +16,7 @@ Public Class mainform
         ' same order, so the retail branch fills the key and description columns with empty
         ' strings. The headers come from the first branch.
         Dim sorgu2 = "select sFisTipi as [FisTipi], rtrim(tbFirma.sAciklama) as [Alıcı Unvan],rtrim(tbFirma.sVergiNo) as [Alıcı V.K.N], " & _
-                    "dteFisTarihi as [Fatura Tarihi],lfisno as [Fatura No], lNetTutar as Tutar,lkdv1+lkdv2+lkdv3+lkdv4+lkdv4 as Kdv, sAciklama4 as [Belge Anahtarı],sAciklama1 as [Açıklama]," & _
+                    "dteFisTarihi as [Fatura Tarihi],lfisno as [Fatura No], lNetTutar as Tutar,lkdv1+lkdv2+lkdv3+lkdv4+lkdv5 as Kdv, sAciklama4 as [Belge Anahtarı],sAciklama1 as [Açıklama]," & _
                     "convert(nvarchar,tbStokFisiMaster.nStokFisiID) as nStokFisiID " & _
                     " from tbStokFisiMaster with(nolock), tbstokFisiAciklamasi with(nolock),tbFirma with(nolock) " & _
                     " where tbStokFisiMaster.nStokFisiID=tbStokFisiAciklamasi.nStokFisiID and tbStokFisiMaster.nFirmaID=tbFirma.nFirmaID " & _
@@ -25,7 +25,7 @@ Public Class mainform
                     "  and dtefisTarihi between '" & dtpFirst.Value.Date & "' and '" & dtpLast.Value.Date & "' " & IIf(cmbDepo.Text <> "", " and tbStokFisiMaster.sDepo='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
                     " union all " & _
                     "select sFisTipi as [FisTipi], rtrim(tbFirma.sAciklama) as [Alıcı Unvan],rtrim(tbFirma.sVergiNo) as [Alıcı V.K.N], " & _
-                    "dteFisTarihi as [Fatura Tarihi],lfisno as [Fatura No], lNetTutar as Tutar,lkdv1+lkdv2+lkdv3+lkdv4+lkdv4 as Kdv, sAciklama4 as [Belge Anahtarı],sAciklama1 as [Açıklama]," & _
+                    "dteFisTarihi as [Fatura Tarihi],lfisno as [Fatura No], lNetTutar as Tutar,lkdv1+lkdv2+lkdv3+lkdv4+lkdv5 as Kdv, sAciklama4 as [Belge Anahtarı],sAciklama1 as [Açıklama]," & _
                     "convert(nvarchar,tbStokFisiMaster.nStokFisiID) as nStokFisiID " & _
                     " from tbStokFisiMaster with(nolock), tbstokFisiAciklamasi with(nolock),tbFirma with(nolock) " & _
                     " where tbStokFisiMaster.nStokFisiID=tbStokFisiAciklamasi.nStokFisiID and tbStokFisiMaster.nFirmaID=tbFirma.nFirmaID" & _
@@ -33,7 +33,7 @@ Public Class mainform
                     " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('FA','HA','KGF') AND lNetTutar<0 and nGirisCikis >= 2 and dtefisTarihi between '" & dtpFirst.Value.Date & "' and '" & dtpLast.Value.Date & "'" & " " & IIf(cmbDepo.Text <> "", " and tbStokFisiMaster.sDepo='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
                     " union all " & _
                     "select sFisTipi as [FisTipi], rtrim(tbMusteri.sAdi)+' '+rtrim(tbMusteri.sSoyAdi) as [Alıcı Ünvani],rtrim(tbMusteri.sVergiNo) as [Alıcı V.K.N], " & _
-                    "dteFaturaTarihi as [Fatura Tarihi],lfaturano as [Fatura No], case when lVadeFarki>0 then lVadeFarki else lNetTutar end  as Tutar,case when lVadeFarki>0 then lVadeKdv else lkdv1+lkdv2+lkdv3+lkdv4+lkdv4 end  as Kdv,'','',tbAlisveris.nAlisVerisID " & _
+                    "dteFaturaTarihi as [Fatura Tarihi],lfaturano as [Fatura No], case when lVadeFarki>0 then lVadeFarki else lNetTutar end  as Tutar,case when lVadeFarki>0 then lVadeKdv else lkdv1+lkdv2+lkdv3+lkdv4+lkdv5 end  as Kdv,'','',tbAlisveris.nAlisVerisID " & _
                     "from tbAlisVeris with(nolock), tbMusteri with(nolock) " & _
                      " where tbAlisVeris.nMusteriID=tbMusteri.nMusteriID " & _
                      " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('P','KR','K','KS','KVF') AND (lNetTutar>0 or lVadeFarki>0) and dteFaturaTarihi  between '" & dtpFirst.Value.Date & "' and '" & dtpLast.Value.Date & "'" & " " & IIf(cmbDepo.Text <> "", " and tbAlisVeris.sMagaza='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
