@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Builds the program, the stand-ins and the tests, starts the stand-ins and runs the tests under
-# Mono and Xvfb. Installs mono and xvfb from Debian's packages where they are missing.
+# Builds the program, the stand-ins and the tests, starts the stand-ins on a fresh sample
+# database and runs the tests under Mono and Xvfb. Installs mono and xvfb from Debian's packages where they are missing.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
@@ -9,6 +9,8 @@ if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
 fi
 export LANG=en_GB.UTF-8 MONO_IOMAP=all
 dotnet build tests/WinnerToQnbEfinans.Tests.vbproj -nologo -v q
+rm -rf stubs/data stubs/out
+source scripts/stubs.sh
 log=$(mktemp)
 set +e
 xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
