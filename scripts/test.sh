@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program, the stand-ins and the tests, starts the stand-ins on a fresh sample
-# database and runs the tests under Mono and Xvfb. Installs mono and xvfb from Debian's packages where they are missing.
+# database and runs the tests under Mono and Xvfb. Installs mono and xvfb from Debian's
+# packages where they are missing.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 if ! command -v mono >/dev/null || ! command -v xvfb-run >/dev/null; then
@@ -13,7 +14,9 @@ rm -rf stubs/data stubs/out
 source scripts/stubs.sh
 log=$(mktemp)
 set +e
-xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+# The tests save settings: a home of their own keeps them out of the user's Mono registry.
+runner="$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+HOME=$(mktemp -d) xvfb-run -a mono "$runner" \
   tests/bin/Debug/net48/WinnerToQnbEfinans.Tests.dll -parallel none 2>&1 | tee "$log"
 rc=${PIPESTATUS[0]}
 set -e
