@@ -172,7 +172,7 @@ Module Program
 
     Private Sub Hata(w As Yazici, no As Integer, mesaj As String)
         Dim e As New Yazici
-        e.I32(no) : e.B(1) : e.B(16) : e.UsVarChar(mesaj) : e.BVarChar("STUB") : e.BVarChar("") : e.I32(1)
+        e.I32(no) : e.B(1) : e.B(14) : e.UsVarChar(mesaj) : e.BVarChar("STUB") : e.BVarChar("") : e.I32(1)
         w.B(&HAA) : w.U16(e.Uzunluk) : w.Bytes(e.ToArray())
     End Sub
 
