@@ -42,11 +42,12 @@ Module qnbEfinans
         Dim UUID As String = Guid.NewGuid.ToString
         ' The number fields hold the year and the nine-digit sequence: ABC + 2026000000001.
         Dim InvoiceNumber As String = IIf(efatura, mainform.txtEFSeri.Text & mainform.numEFNo.Value, mainform.txtEASeri.Text & mainform.numEANo.Value)
+        Dim Senaryo As String = IIf(efatura, "TEMELFATURA", "EARSIVFATURA")
         Dim xml As String
         If perakende Then
-            xml = CreateXML.CreateXml_P(fb, odm, klm, UUID, InvoiceNumber, IIf(efatura, "TEMELFATURA", "EARSIVFATURA"), genel)
+            xml = CreateXML.CreateXml_P(fb, odm, klm, UUID, InvoiceNumber, Senaryo, genel)
         Else
-            xml = CreateXML.CreateXml_S(fb, klm, UUID, InvoiceNumber, IIf(efatura, "TEMELFATURA", "EARSIVFATURA"), genel)
+            xml = CreateXML.CreateXml_S(fb, klm, UUID, InvoiceNumber, Senaryo, genel)
         End If
         ' The note is one more cbc:Note, which the UBL sequence places before DocumentCurrencyCode.
         If note <> "" Then xml = xml.Replace("<cbc:DocumentCurrencyCode>", "<cbc:Note>" & System.Security.SecurityElement.Escape(note) & "</cbc:Note>    <cbc:DocumentCurrencyCode>")
