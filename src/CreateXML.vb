@@ -428,7 +428,7 @@ Module CreateXML
         xml += "        </cac:Contact>"
 
         If Len(mainform.txtQnbVkn.Text) = 11 Then
-            Dim adsoyad() As String = Split(fb("sAciklama"), " ")
+            Dim adsoyad() As String = Split(genel("sFirmaAdi"), " ")
             xml += "        <cac:Person>"
             xml += ("                    <cbc:FirstName>" & XmlText(adsoyad(0)) & "</cbc:FirstName>")
             xml += ("                    <cbc:FamilyName>" & XmlText(adsoyad(adsoyad.Length - 1)) & "</cbc:FamilyName>")

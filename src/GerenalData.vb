@@ -16,7 +16,7 @@ Module GerenalData
     Function GetSqlBuild(connectionString As String, queryString As String, ParamArray parametreler() As SqlClient.SqlParameter) As Boolean      'sadece sql komutu çalıştırılması için
         Using connection As New SqlClient.SqlConnection(connectionString)
             ' Set dateformat dmy makes date literals read as day-month-year. On error the message
-            ' goes to the console and False is returned.
+            ' is shown and False is returned.
             Dim comm As New SqlClient.SqlCommand("set dateformat dmy " & queryString, connection)
             comm.Parameters.AddRange(parametreler)
             Try
@@ -24,7 +24,7 @@ Module GerenalData
                 ' True only when at least one row was affected.
                 Return (comm.ExecuteNonQuery <> 0)
             Catch ex As Exception
-                Console.WriteLine(ex.Message)
+                MsgBox(ex.Message & " (" & queryString & ")")
             End Try
         End Using
     End Function
@@ -46,9 +46,10 @@ Module GerenalData
         Return DT
     End Function
 
-    Function GetDataSetFromAdapter(dataSet As DataSet, connectionString As String, queryString As String) As DataSet
+    Function GetDataSetFromAdapter(dataSet As DataSet, connectionString As String, queryString As String, ParamArray parametreler() As SqlClient.SqlParameter) As DataSet
         Using connection As New SqlClient.SqlConnection(connectionString)
             Dim adapter As New SqlClient.SqlDataAdapter("set dateformat dmy " & queryString, connection)
+            adapter.SelectCommand.Parameters.AddRange(parametreler)
             Try
                 connection.Open()
                 adapter.Fill(dataSet)

@@ -22,7 +22,7 @@ Public Class mainform
                     " where tbStokFisiMaster.nStokFisiID=tbStokFisiAciklamasi.nStokFisiID and tbStokFisiMaster.nFirmaID=tbFirma.nFirmaID " & _
                     " and tbStokFisiMaster.nStokFisiID not in (select nStokFisiId from tbStokFisiMasterEfatura with(nolock))" & _
                     " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('FS','HS','KF','MF') AND lNetTutar>0 and nGirisCikis >= 3 " & _
-                    "  and dtefisTarihi between '" & dtpFirst.Value.Date & "' and '" & dtpLast.Value.Date & "' " & IIf(cmbDepo.Text <> "", " and tbStokFisiMaster.sDepo='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
+                    "  and dtefisTarihi between @ilk and @son " & IIf(cmbDepo.Text <> "", " and tbStokFisiMaster.sDepo='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
                     " union all " & _
                     "select sFisTipi as [FisTipi], rtrim(tbFirma.sAciklama) as [Alıcı Unvan],rtrim(tbFirma.sVergiNo) as [Alıcı V.K.N], " & _
                     "dteFisTarihi as [Fatura Tarihi],lfisno as [Fatura No], lNetTutar as Tutar,lkdv1+lkdv2+lkdv3+lkdv4+lkdv5 as Kdv, sAciklama4 as [Belge Anahtarı],sAciklama1 as [Açıklama]," & _
@@ -30,15 +30,15 @@ Public Class mainform
                     " from tbStokFisiMaster with(nolock), tbstokFisiAciklamasi with(nolock),tbFirma with(nolock) " & _
                     " where tbStokFisiMaster.nStokFisiID=tbStokFisiAciklamasi.nStokFisiID and tbStokFisiMaster.nFirmaID=tbFirma.nFirmaID" & _
                     " and tbStokFisiMaster.nStokFisiID not in (select nStokFisiId from tbStokFisiMasterEfatura with(nolock)) " & _
-                    " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('FA','HA','KGF') AND lNetTutar<0 and nGirisCikis >= 2 and dtefisTarihi between '" & dtpFirst.Value.Date & "' and '" & dtpLast.Value.Date & "'" & " " & IIf(cmbDepo.Text <> "", " and tbStokFisiMaster.sDepo='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
+                    " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('FA','HA','KGF') AND lNetTutar<0 and nGirisCikis >= 2 and dtefisTarihi between @ilk and @son" & " " & IIf(cmbDepo.Text <> "", " and tbStokFisiMaster.sDepo='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
                     " union all " & _
                     "select sFisTipi as [FisTipi], rtrim(tbMusteri.sAdi)+' '+rtrim(tbMusteri.sSoyAdi) as [Alıcı Ünvani],rtrim(tbMusteri.sVergiNo) as [Alıcı V.K.N], " & _
                     "dteFaturaTarihi as [Fatura Tarihi],lfaturano as [Fatura No], case when lVadeFarki>0 then lVadeFarki else lNetTutar end  as Tutar,case when lVadeFarki>0 then lVadeKdv else lkdv1+lkdv2+lkdv3+lkdv4+lkdv5 end  as Kdv,'','',tbAlisveris.nAlisVerisID " & _
                     "from tbAlisVeris with(nolock), tbMusteri with(nolock) " & _
                      " where tbAlisVeris.nMusteriID=tbMusteri.nMusteriID " & _
-                     " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('P','KR','K','KS','KVF') AND (lNetTutar>0 or lVadeFarki>0) and dteFaturaTarihi  between '" & dtpFirst.Value.Date & "' and '" & dtpLast.Value.Date & "'" & " " & IIf(cmbDepo.Text <> "", " and tbAlisVeris.sMagaza='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
+                     " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('P','KR','K','KS','KVF') AND (lNetTutar>0 or lVadeFarki>0) and dteFaturaTarihi  between @ilk and @son" & " " & IIf(cmbDepo.Text <> "", " and tbAlisVeris.sMagaza='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
                     " and ( nAlisVerisID in (select nAlisVerisID from tbAlisVerisEFatura with(nolock) where bGonderildi=0 or len(ID)<10 ) or nAlisVerisID not in (select nAlisVerisID from tbAlisVerisEFatura with(nolock)))"
-        veri = GerenalData.GetDataSetFromAdapter(veri, GerenalData.connString(), sorgu2)
+        veri = GerenalData.GetDataSetFromAdapter(veri, GerenalData.connString(), sorgu2, New SqlClient.SqlParameter("@ilk", dtpFirst.Value.Date), New SqlClient.SqlParameter("@son", dtpLast.Value.Date))
         DGV1.DataSource = veri.Tables(0)
     End Sub
 #Region "ERP Ayarları"

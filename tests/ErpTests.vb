@@ -57,7 +57,7 @@ Public Class ErpTests
     ''' tbStokFisiMasterEfatura), 105 (another movement type), 106 (another day), 202 (sent).
     ''' </summary>
     <Fact>
-    Public Sub Listele_ShowsTheUnsentRowsWithTheirVat()
+    Public Sub Listele_ShowsTheUnsentRowsWithTheirVatInAnyCulture()
         FormThread.Calistir(
             Sub(f)
                 Baglan(f)
@@ -69,6 +69,8 @@ Public Class ErpTests
                 Assert.Equal(18D, liste("201"))
                 Assert.Equal(9D, liste("203"))
                 Assert.Equal({"102", "201"}, Listele(f, #11/2/2026#, "3").Keys.OrderBy(Function(k) k).ToArray())
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+                Assert.Equal({"101", "102", "103", "201", "203"}, Listele(f, #11/2/2026#).Keys.OrderBy(Function(k) k).ToArray())
             End Sub)
     End Sub
 End Class

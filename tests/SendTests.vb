@@ -3,6 +3,7 @@ Imports System.Xml.Linq
 ''' <summary>Job 8, Fatura Oluştur, against both stand-ins that scripts/test.sh starts.</summary>
 Public Class SendTests
     Private Shared ReadOnly Cbc As XNamespace = "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2"
+    Private Shared ReadOnly Cac As XNamespace = "urn:oasis:names:specification:ubl:schema:xsd:CommonAggregateComponents-2"
 
     ''' <summary>The stand-in's output folder, stubs/out above the test's folder.</summary>
     Private Shared Function Fatura(no As String) As XDocument
@@ -76,10 +77,11 @@ Public Class SendTests
     End Sub
 
     <Fact>
-    Public Sub ReturnSlip_ArrivesAsIade()
+    Public Sub ReturnSlipOfATcknSeller_ArrivesAsIadeWithTheCompanyAsPerson()
         FormThread.Calistir(
             Sub(f)
                 Hazirla(f)
+                f.txtQnbVkn.Text = "12345678901"
                 f.numEANo.Value = 2026000000201D
                 ErpTests.Listele(f, #11/3/2026#)
                 Sec(f, "112")
@@ -87,6 +89,8 @@ Public Class SendTests
                 Dim belge = Fatura("EAS2026000000201")
                 Assert.Equal("IADE", belge.Root.Element(Cbc + "InvoiceTypeCode").Value)
                 Assert.Equal("118.00", belge.Root.Descendants(Cbc + "PayableAmount").Single().Value)
+                Dim satici = belge.Root.Element(Cac + "AccountingSupplierParty").Element(Cac + "Party").Element(Cac + "Person")
+                Assert.Equal("Örnek A.Ş.", satici.Element(Cbc + "FirstName").Value & " " & satici.Element(Cbc + "FamilyName").Value)
             End Sub)
     End Sub
 

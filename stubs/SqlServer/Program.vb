@@ -206,7 +206,7 @@ Module Program
         Done(w, 0, 0, &HFE)
     End Sub
 
-    ''' <summary>An RPC parameter's TYPE_INFO and value: the character types, INTN and BITN.</summary>
+    ''' <summary>An RPC parameter's TYPE_INFO and value: the character types, INTN, BITN and DATETIMN.</summary>
     Private Function Deger(v As Byte(), ByRef i As Integer) As Object
         Dim tip = v(i) : i += 1
         Select Case tip
@@ -245,6 +245,12 @@ Module Program
                 If uzunluk = 0 Then Return DBNull.Value
                 If uzunluk = 4 Then Return CLng(BitConverter.ToInt32(BitConverter.GetBytes(sonuc), 0))
                 Return sonuc
+            Case &H6F
+                Dim uzunluk = v(i + 1) : i += 2
+                If uzunluk = 0 Then Return DBNull.Value
+                Dim t = New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(v, i)).AddMilliseconds(BitConverter.ToUInt32(v, i + 4) * 10 / 3)
+                i += uzunluk
+                Return t.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)
             Case Else
                 Throw New NotSupportedException("parameter type " & tip)
         End Select
