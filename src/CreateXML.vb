@@ -159,7 +159,7 @@ Module CreateXML
         xml += ("    <cbc:ProfileID>" & Senaryo & "</cbc:ProfileID> ")
         xml += ("    <cbc:ID>" & InvoiceNumber & "</cbc:ID>  ")
         xml += "    <cbc:CopyIndicator>false</cbc:CopyIndicator>"
-        xml += ("    <cbc:UUID>" & UUID.ToString & "</cbc:UUID>")
+        xml += ("    <cbc:UUID>" & UUID & "</cbc:UUID>")
         ' Issue date and time come from the local clock when the XML is built, not from
         ' dteFaturaTarihi, which appears only under OrderReference.
         xml += ("    <cbc:IssueDate>" & Format(Now, "yyyy-MM-dd") & "</cbc:IssueDate>")
@@ -340,8 +340,6 @@ Module CreateXML
     ''' </summary>
     Public Function CreateXml_S(fb As DataRow, klm As DataTable, UUID As String, InvoiceNumber As String, Senaryo As String, genel As DataRow) As String
         Dim xml As String = ""
-        Dim baslik As String = ""
-        Dim siparisAdsoyad As String = ""
         fb("sDepo") = RTrim(fb("sDepo"))
         fb("sVergiNo") = RTrim(fb("sVergiNo"))
         If fb("sVergiNo") = "" Then fb("sVergiNo") = "11111111111"
@@ -357,7 +355,7 @@ Module CreateXML
         xml += ("    <cbc:ProfileID>" & Senaryo & "</cbc:ProfileID> ")
         xml += ("    <cbc:ID>" & InvoiceNumber & "</cbc:ID>  ")
         xml += "    <cbc:CopyIndicator>false</cbc:CopyIndicator>"
-        xml += ("    <cbc:UUID>" & UUID.ToString & "</cbc:UUID>")
+        xml += ("    <cbc:UUID>" & UUID & "</cbc:UUID>")
         xml += ("    <cbc:IssueDate>" & Format(Now, "yyyy-MM-dd") & "</cbc:IssueDate>")
         xml += ("    <cbc:IssueTime>" & Format(Now, "HH:mm:ss") & "</cbc:IssueTime>")
         ' For receipt records, nGirisCikis 2 marks a return.
