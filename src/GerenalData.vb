@@ -38,7 +38,7 @@ Module GerenalData
             connection.Open()
             SqlAdapter.Fill(DT)
         Catch ex As Exception
-            MsgBox(ex.Message & " (" & sqlCumle & ")", )
+            MsgBox(ex.Message & " (" & sqlCumle & ")")
         End Try
         SqlAdapter.Dispose()
         connection.Close()

@@ -15,7 +15,7 @@ Public Class mainform
         ' negative one, and retail sales. Every branch must return the same ten columns in the
         ' same order, so the retail branch fills the key and description columns with empty
         ' strings. The headers come from the first branch.
-        Dim sorgu2 = "select sFisTipi as [FisTipi], rtrim(tbFirma.sAciklama) as [Alıcı Unvan],rtrim(tbFirma.sVergiNo) as [Alıcı V.K.N], " & _
+        Dim sorgu = "select sFisTipi as [FisTipi], rtrim(tbFirma.sAciklama) as [Alıcı Unvan],rtrim(tbFirma.sVergiNo) as [Alıcı V.K.N], " & _
                     "dteFisTarihi as [Fatura Tarihi],lfisno as [Fatura No], lNetTutar as Tutar,lkdv1+lkdv2+lkdv3+lkdv4+lkdv5 as Kdv, sAciklama4 as [Belge Anahtarı],sAciklama1 as [Açıklama]," & _
                     "convert(nvarchar,tbStokFisiMaster.nStokFisiID) as nStokFisiID " & _
                     " from tbStokFisiMaster with(nolock), tbstokFisiAciklamasi with(nolock),tbFirma with(nolock) " & _
@@ -38,7 +38,7 @@ Public Class mainform
                      " where tbAlisVeris.nMusteriID=tbMusteri.nMusteriID " & _
                      " and sHareketTipi = '" & Replace(cmbHT.Text, "'", "''") & "' and sFisTipi in ('P','KR','K','KS','KVF') AND (lNetTutar>0 or lVadeFarki>0) and dteFaturaTarihi  between @ilk and @son" & " " & IIf(cmbDepo.Text <> "", " and tbAlisVeris.sMagaza='" & Replace(cmbDepo.Text, "'", "''") & "' ", " ") & " " & _
                     " and ( nAlisVerisID in (select nAlisVerisID from tbAlisVerisEFatura with(nolock) where bGonderildi=0 or len(ID)<10 ) or nAlisVerisID not in (select nAlisVerisID from tbAlisVerisEFatura with(nolock)))"
-        veri = GerenalData.GetDataSetFromAdapter(veri, GerenalData.connString(), sorgu2, New SqlClient.SqlParameter("@ilk", dtpFirst.Value.Date), New SqlClient.SqlParameter("@son", dtpLast.Value.Date))
+        veri = GerenalData.GetDataSetFromAdapter(veri, GerenalData.connString(), sorgu, New SqlClient.SqlParameter("@ilk", dtpFirst.Value.Date), New SqlClient.SqlParameter("@son", dtpLast.Value.Date))
         DGV1.DataSource = veri.Tables(0)
     End Sub
 #Region "ERP Ayarları"
