@@ -1,4 +1,7 @@
-''' <summary>Jobs 2, 6 and 7 against the SQL Server stand-in that scripts/test.sh starts.</summary>
+''' <summary>
+''' The database list, the Hareket Tipi and Depo lists and Listele, against the SQL Server
+''' stand-in that scripts/test.sh starts.
+''' </summary>
 Public Class ErpTests
     Public Shared Sub Baglan(f As WinnerToQnbEfinans.mainform, Optional sifre As String = "Winner.2026")
         f.txtSqlServer.Text = "127.0.0.1"

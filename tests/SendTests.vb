@@ -1,6 +1,6 @@
 Imports System.Xml.Linq
 
-''' <summary>Job 8, Fatura Oluştur, against both stand-ins that scripts/test.sh starts.</summary>
+''' <summary>Fatura Oluştur against both stand-ins that scripts/test.sh starts.</summary>
 Public Class SendTests
     Private Shared ReadOnly Cbc As XNamespace = "urn:oasis:names:specification:ubl:schema:xsd:CommonBasicComponents-2"
     Private Shared ReadOnly Cac As XNamespace = "urn:oasis:names:specification:ubl:schema:xsd:CommonAggregateComponents-2"

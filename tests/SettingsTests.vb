@@ -1,4 +1,4 @@
-''' <summary>Jobs 1, 3, 4 and 5: what the window saves is read back by the next start.</summary>
+''' <summary>What the window saves is read back by the next start.</summary>
 Public Class SettingsTests
     <Fact>
     Public Sub ErpKaydet_NextStartShowsSqlSettings()
